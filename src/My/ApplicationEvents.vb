@@ -1,0 +1,10 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ' Il login precede la finestra principale: Annulla termina il programma.
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            e.Cancel = New frmLogin().ShowDialog() <> DialogResult.OK
+        End Sub
+    End Class
+End Namespace
