@@ -1,17 +1,20 @@
 Public Class frmPrincipale
 
     Private Sub cmdDescrizioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDescrizioni.Click
-        Dim frm As New frmDesvar
-        frm.ShowDialog()
+        Using frm As New frmDesvar
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub cmdCambiaPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCambiaPassword.Click
-        Dim frm As New frmCambiaPassword
-        frm.avvia(My.User.Name)
+        Using frm As New frmCambiaPassword
+            frm.avvia(My.User.Name)
+        End Using
     End Sub
 
     Private Sub cmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStampa.Click
-        Dim frm As New frmStampa
-        frm.stampa("rptPreventivo", CInt(numPreventivo.Value))
+        Using frm As New frmStampa
+            frm.stampa("rptPreventivo", CInt(numPreventivo.Value))
+        End Using
     End Sub
 End Class

@@ -9,9 +9,11 @@ Public Class AccessoTests
                               frm.Controls("txtLogin").Text = nome
                               frm.Controls("txtPassword").Text = password
                               CType(frm.Controls("OK"), Button).PerformClick()
-                              If frm.Visible Then CType(frm.Controls("Cancel"), Button).PerformClick()
+                              If frm.DialogResult <> DialogResult.OK Then CType(frm.Controls("Cancel"), Button).PerformClick()
                           End Sub)
-        Return New frmLogin().ShowDialog()
+        Using login As New frmLogin()
+            Return login.ShowDialog()
+        End Using
     End Function
 
     Private Function Hash(login As String) As Object
@@ -50,7 +52,9 @@ Public Class AccessoTests
                                        If dopo IsNot Nothing Then dopo(frm)
                                        If frm.Visible Then frm.Close()
                                    End Sub)
-        New frmPrincipale().ShowDialog()
+        Using principale As New frmPrincipale()
+            principale.ShowDialog()
+        End Using
     End Sub
 
     <Fact>

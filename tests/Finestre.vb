@@ -1,8 +1,7 @@
 Imports System.Reflection
 
 ' Acts on the windows a job opens while a test runs, from a timer of the test's own thread (a
-' modal window keeps the thread's message loop turning, and a box opened by an action is answered
-' from the nested loop): each message box's text is kept in
+' modal window keeps the thread's message loop turning): each message box's text is kept in
 ' Testi and its button named next in the queue (else "OK") is pressed; a form of a type given
 ' to Su gets its action once, when it is shown.
 Public Class Finestre
@@ -12,6 +11,7 @@ Public Class Finestre
     Private ReadOnly risposte As New Queue(Of String)
     Private ReadOnly azioni As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly viste As New HashSet(Of Form)
+    Private errore As Exception
     Private WithEvents orologio As New Timer With {.Interval = 100}
 
     Public Sub New(ParamArray risposte() As String)
@@ -41,13 +41,23 @@ Public Class Finestre
                 viste.Add(f)
                 Dim azione = azioni(i).Value
                 azioni.RemoveAt(i)
-                azione(f)
+                ' Run after this tick, so that the timer goes on ticking in the loops it opens.
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        azione(f)
+                                                    Catch ex As Exception
+                                                        If errore Is Nothing Then errore = ex
+                                                        f.Close()
+                                                    End Try
+                                                End Sub))
                 Exit For
             End If
         Next
     End Sub
 
+    ' A failed action closed its form; its exception fails the test here.
     Public Sub Dispose() Implements IDisposable.Dispose
         orologio.Dispose()
+        If errore IsNot Nothing Then Throw New Exception(errore.Message, errore)
     End Sub
 End Class
