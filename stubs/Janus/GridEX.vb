@@ -14,6 +14,12 @@ Namespace Global.Janus.Windows.GridEX
             If CurrentCellAddress.Y <> NewRowIndex Then BindingContext(DataSource, DataMember).EndCurrentEdit()
         End Sub
 
+        ' A new record starts only from the row after the last record: while the list is filled, the
+        ' grid can be moved onto that row before it has the rows of the records just added.
+        Protected Overrides Sub OnUserAddedRow(ByVal e As Global.System.Windows.Forms.DataGridViewRowEventArgs)
+            If NewRowIndex = BindingContext(DataSource, DataMember).Count Then MyBase.OnUserAddedRow(e)
+        End Sub
+
         ' A cell typed in the new record's row adds that row to the table: the grid then moves on
         ' to a blank row for the next record.
         Protected Overrides Sub OnCellEndEdit(ByVal e As Global.System.Windows.Forms.DataGridViewCellEventArgs)
