@@ -39,10 +39,6 @@ Public Class AccessoTests
 
     ' Opens Cambia password from the main window for the logged-in user, and types the fields.
     Private Shared Sub Cambia(f As Finestre, login As String, vecchia As String, nuova1 As String, nuova2 As String, Optional dopo As Action(Of Form) = Nothing)
-        f.Su(Of frmPrincipale)(Sub(p)
-                                   CType(p.Controls("cmdCambiaPassword"), Button).PerformClick()
-                                   p.Close()
-                               End Sub)
         f.Su(Of frmCambiaPassword)(Sub(frm)
                                        Assert.Equal(login, frm.Controls("txtLogin").Text)
                                        frm.Controls("txtOldPassword").Text = vecchia
@@ -52,9 +48,7 @@ Public Class AccessoTests
                                        If dopo IsNot Nothing Then dopo(frm)
                                        If frm.Visible Then frm.Close()
                                    End Sub)
-        Using principale As New frmPrincipale()
-            principale.ShowDialog()
-        End Using
+        f.DallaPrincipale(Sub(p) CType(p.Controls("cmdCambiaPassword"), Button).PerformClick())
     End Sub
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class DesvarTests
     ' Opens Gestione descrizioni as the main window does; the action works on the grid and the form.
     Private Shared Sub Apri(f As Finestre, azione As Action(Of GridEX, Form))
         f.Su(Of frmDesvar)(Sub(frm) azione(CType(frm.Controls.Find("grdDesVar", True).Single(), GridEX), frm))
-        Call New frmDesvar().ShowDialog()
+        f.DallaPrincipale(Sub(p) CType(p.Controls("cmdDescrizioni"), Button).PerformClick())
     End Sub
 
     Private Shared Sub Premi(frm As Form, bottone As String)

@@ -55,6 +55,18 @@ Public Class Finestre
         Next
     End Sub
 
+    ' Opens the main window, as after the login, and runs an action on it (such as pressing one of
+    ' its entries); then closes it.
+    Public Sub DallaPrincipale(azione As Action(Of Form))
+        Su(Of frmPrincipale)(Sub(p)
+                                 azione(p)
+                                 p.Close()
+                             End Sub)
+        Using principale As New frmPrincipale()
+            principale.ShowDialog()
+        End Using
+    End Sub
+
     ' A failed action closed its form; its exception fails the test here.
     Public Sub Dispose() Implements IDisposable.Dispose
         orologio.Dispose()

@@ -20,8 +20,9 @@ Public Class StampaTests
         Return viewer.Controls(0).Text
     End Function
 
-    ' Stampa as the main window calls it; returns what the window shows. (Under Xvfb with no window
-    ' manager the shown window reports Normal, so the state asked for is read before it opens.)
+    ' Stampa preventivo from the main window with the number typed there; returns what the window
+    ' shows. (Under Xvfb with no window manager a shown window reports Normal, so the state asked
+    ' for is read from a new one.)
     Private Shared Function Stampa(numero As Integer) As String
         Dim testo As String = Nothing
         Using f As New Finestre()
@@ -29,9 +30,13 @@ Public Class StampaTests
                                    testo = Mostrato(frm.Controls.OfType(Of CrystalReportViewer)().Single())
                                    frm.Close()
                                End Sub)
-            Dim finestra As New frmStampa()
-            Assert.Equal(FormWindowState.Maximized, finestra.WindowState)
-            finestra.stampa("rptPreventivo", numero)
+            Using finestra As New frmStampa()
+                Assert.Equal(FormWindowState.Maximized, finestra.WindowState)
+            End Using
+            f.DallaPrincipale(Sub(p)
+                                  CType(p.Controls("numPreventivo"), NumericUpDown).Value = numero
+                                  CType(p.Controls("cmdStampa"), Button).PerformClick()
+                              End Sub)
             Assert.Empty(f.Testi)
         End Using
         Return testo

@@ -21,7 +21,6 @@ Namespace Global.System.Data.OleDb
             _command.Dispose()
         End Sub
 
-
         Public Overrides ReadOnly Property Depth() As Integer
             Get
                 Return _reader.Depth
