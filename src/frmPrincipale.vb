@@ -14,7 +14,9 @@ Public Class frmPrincipale
 
     Private Sub cmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStampa.Click
         Using frm As New frmStampa
-            frm.stampa("rptPreventivo", CInt(numPreventivo.Value))
+            Dim numero As Integer
+            Integer.TryParse(numPreventivo.Text, numero)
+            frm.stampa("rptPreventivo", numero)
         End Using
     End Sub
 End Class

@@ -20,10 +20,10 @@ Public Class StampaTests
         Return viewer.Controls(0).Text
     End Function
 
-    ' Stampa preventivo from the main window with the number typed there; returns what the window
-    ' shows. (Under Xvfb with no window manager a shown window reports Normal, so the state asked
-    ' for is read from a new one.)
-    Private Shared Function Stampa(numero As Integer) As String
+    ' Stampa preventivo from the main window with the number typed over the field's selected text;
+    ' returns what the window shows. (Under Xvfb with no window manager a shown window reports
+    ' Normal, so the state asked for is read from a new one.)
+    Private Shared Function Stampa(numero As String) As String
         Dim testo As String = Nothing
         Using f As New Finestre()
             f.Su(Of frmStampa)(Sub(frm)
@@ -34,7 +34,9 @@ Public Class StampaTests
                 Assert.Equal(FormWindowState.Maximized, finestra.WindowState)
             End Using
             f.DallaPrincipale(Sub(p)
-                                  CType(p.Controls("numPreventivo"), NumericUpDown).Value = numero
+                                  Dim campo = p.Controls("numPreventivo").Controls.OfType(Of TextBox)().Single()
+                                  campo.SelectAll()
+                                  campo.SelectedText = numero
                                   CType(p.Controls("cmdStampa"), Button).PerformClick()
                               End Sub)
             Assert.Empty(f.Testi)
@@ -48,7 +50,7 @@ Public Class StampaTests
 
     <Fact>
     Public Sub StampaMostraIlPreventivoELeSueRighe()
-        Dim testo = Stampa(7)
+        Dim testo = Stampa("7")
         Assert.Equal(Righe("pre_id: 7", "pre_idprec: ", "pre_id_rifest: ", "pre_accettato: True", "pre_dir: False",
                            "pre_data: " & New Date(2024, 3, 15).ToString(), "pre_codcli: C01", "cli_ragsoc: Rossi Srl",
                            "pre_descrizione: Manuale pressa", "pre_notegenerali: Consegna in 30 giorni", "",
@@ -58,8 +60,9 @@ Public Class StampaTests
     End Sub
 
     <Fact>
-    Public Sub UnNumeroSenzaPreventivoDaUnaStampaVuota()
-        Assert.Equal(Righe("rptRighePreventivo", ""), Stampa(99))
+    Public Sub UnNumeroSenzaPreventivoOIlCampoVuotoDannoUnaStampaVuota()
+        Assert.Equal(Righe("rptRighePreventivo", ""), Stampa("99"))
+        Assert.Equal(Righe("rptRighePreventivo", ""), Stampa(""))
     End Sub
 
     <Fact>
