@@ -38,6 +38,7 @@ Public Class SampleIIdentity
     Dim cmdGetHash As OleDbCommand
     Dim cmdGetSalt As OleDbCommand
     Dim cmdAddUser As OleDbCommand
+    Dim cmdCountUsers As OleDbCommand
     Public Sub New(ByVal name As String, ByVal password As String)
         creaCommand()
         If IsValidNameAndPassword(name, password) Then
@@ -95,14 +96,20 @@ Public Class SampleIIdentity
             Else
                 If GetHashedPassword(username) Is Nothing Then
                     connessione.Open()
-                    cmdAddUser.Parameters("@Login").Value = username
+                    'Only the first login, on an empty Accesso table, adds its user
+                    If CInt(cmdCountUsers.ExecuteScalar) > 0 Then
+                        connessione.Close()
+                        Return False
+                    End If
+                    cmdAddUser.Parameters("@Login").Value = Trim(username).ToLower
                     cmdAddUser.ExecuteNonQuery()
                     connessione.Close()
                     MsgBox("Ti invito a cambiare la password vuota con una più appropriata!")
                     Return True
                 Else
                     If GetHashedPassword(username) = "" Then
-                        Return True
+                        'An empty hash stands for the empty password
+                        Return Trim(password) = ""
                     Else
                         Return False
                     End If
@@ -168,6 +175,8 @@ Public Class SampleIIdentity
 
         cmdAddUser = New OleDbCommand("INSERT INTO Accesso (Login,Hash) VALUES (?,'')", connessione)
         cmdAddUser.Parameters.Add(New OleDbParameter("@Login", OleDbType.VarChar))
+
+        cmdCountUsers = New OleDbCommand("SELECT COUNT(*) FROM Accesso", connessione)
 
 
     End Sub

@@ -123,7 +123,6 @@ Partial Class frmCambiaPassword
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtLogin.Location = New System.Drawing.Point(134, 22)
         Me.txtLogin.Name = "txtLogin"
-        Me.txtLogin.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtLogin.ReadOnly = True
         Me.txtLogin.Size = New System.Drawing.Size(260, 21)
         Me.txtLogin.TabIndex = 11

@@ -46,12 +46,15 @@ Public Class frmCambiaPassword
                 ' 3) Modifica password in db 
                 Dim ris As Integer
 
-                connessione.Open()
-                cmdUpdateAccesso.Parameters("@Hash").Value = s64
-                cmdUpdateAccesso.Parameters("@Salt").Value = salt
-                cmdUpdateAccesso.Parameters("@Login").Value = Trim(txtLogin.Text).ToLower
-                ris = cmdUpdateAccesso.ExecuteNonQuery
-                connessione.Close()
+                Try
+                    connessione.Open()
+                    cmdUpdateAccesso.Parameters("@Hash").Value = s64
+                    cmdUpdateAccesso.Parameters("@Salt").Value = salt
+                    cmdUpdateAccesso.Parameters("@Login").Value = Trim(txtLogin.Text).ToLower
+                    ris = cmdUpdateAccesso.ExecuteNonQuery
+                Finally
+                    connessione.Close()
+                End Try
 
 
                 MsgBox("La password è stata modificata!")
@@ -74,19 +77,22 @@ Public Class frmCambiaPassword
 
     Private Function GetSalt(ByVal username As String) As String
 
-        connessione.Open()
-        cmdGetSalt.Parameters("@Login").Value = Trim(username).ToLower
-        Dim rd As OleDb.OleDbDataReader = cmdGetSalt.ExecuteReader
         Dim ris As String
+        Try
+            connessione.Open()
+            cmdGetSalt.Parameters("@Login").Value = Trim(username).ToLower
+            Dim rd As OleDb.OleDbDataReader = cmdGetSalt.ExecuteReader
 
-        If rd.Read Then
-            ris = rd("Salt").ToString
-        Else
-            ris = ""
-        End If
+            If rd.Read Then
+                ris = rd("Salt").ToString
+            Else
+                ris = ""
+            End If
 
-        rd.Close()
-        connessione.Close()
+            rd.Close()
+        Finally
+            connessione.Close()
+        End Try
 
         Return (ris)
 

@@ -30,11 +30,13 @@ Public Class frmDesvar
                     Me.DBPreventiviPrivirioDataSet.DesVar.AcceptChanges()
                     MsgBox("Salvataggio effettuato.", MsgBoxStyle.Information)
                 Catch ex As Exception
+                    ' The window stays open with the edits kept for another try.
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
             End If
         End If
-        ' Runs even when saving fails or is declined, so unsaved edits are discarded.
+        ' Runs when saving is done or declined; declined edits are discarded.
         Me.Close()
     End Sub
 End Class

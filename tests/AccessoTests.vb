@@ -28,13 +28,16 @@ Public Class AccessoTests
             Assert.Equal("", Hash("mario"))
             Assert.Contains("Ti invito a cambiare", f.Testi(0))
         End Using
-        ' A password stored for mario: only that one lets him in.
+        ' A password stored for mario: only that one lets him in. Another new name is refused.
         Using f As New Finestre()
-            Cambia(f, "mario", "x", "segreta", "segreta")
+            Cambia(f, "mario", "", "segreta", "segreta")
             Assert.Equal(DialogResult.OK, Accedi(f, "mario", "segreta"))
             Assert.Equal(DialogResult.Cancel, Accedi(f, "mario", "x"))
             Assert.Equal("Login o Password sbagliata!", f.Testi.Last())
+            Assert.Equal(DialogResult.Cancel, Accedi(f, "luigi", "qualsiasi"))
+            Assert.Equal("Login o Password sbagliata!", f.Testi.Last())
         End Using
+        Assert.Equal(1, TestDb.Sql(db, "SELECT Login FROM Accesso").Rows.Count)
     End Sub
 
     ' Opens Cambia password from the main window for the logged-in user, and types the fields.
@@ -59,10 +62,10 @@ Public Class AccessoTests
                         Assert.Equal("", frm.Controls("txtOldPassword").Text & frm.Controls("txtNewPassword1").Text & frm.Controls("txtNewPassword2").Text)
                     End Sub
         Using f As New Finestre()
-            Assert.Equal(DialogResult.OK, Accedi(f, "anna", "qualsiasi"))
-            Cambia(f, "anna", "qualsiasi", "a", "b", vuoti)
+            Assert.Equal(DialogResult.OK, Accedi(f, "anna", ""))
+            Cambia(f, "anna", "", "a", "b", vuoti)
             Assert.Equal("La verifica della nuova password non corrisponde?", f.Testi.Last())
-            Cambia(f, "anna", "qualsiasi", "uno", "uno")
+            Cambia(f, "anna", "", "uno", "uno")
             Assert.Equal("La password è stata modificata!", f.Testi.Last())
             Dim stored = Hash("anna")
             Assert.NotEqual("", stored)
@@ -77,19 +80,21 @@ Public Class AccessoTests
         TestDb.Sql(db, "INSERT INTO Accesso (Login, Hash, Salt) VALUES ('luca', 'nonunhash', 's')")
         Assert.True(New SampleIPrincipal("luca", "x").IsInRole("Guest"))
         TestDb.Sql(db, "UPDATE Accesso SET Hash = ''")
-        Dim IP As New SampleIPrincipal("luca", "x")
+        ' An empty hash lets in the empty password alone.
+        Assert.True(New SampleIPrincipal("luca", "x").IsInRole("Guest"))
+        Dim IP As New SampleIPrincipal("luca", " ")
         Assert.True(IP.IsInRole("Administrator"))
         Assert.False(IP.IsInRole("Guest"))
     End Sub
 
     <Fact>
-    Public Sub UnLoginSalvatoConMaiuscoleVieneTrovato()
+    Public Sub UnLoginConMaiuscoleVieneTrovato()
         Using f As New Finestre()
             Assert.True(New SampleIPrincipal("Paolo", "").Identity.IsAuthenticated)
             Assert.Single(f.Testi)
-            Assert.Equal("Paolo", TestDb.Sql(db, "SELECT Login FROM Accesso").Rows(0)(0))
+            Assert.Equal("paolo", TestDb.Sql(db, "SELECT Login FROM Accesso").Rows(0)(0))
             ' Found again by the lower-cased look-up: no second row, no second message.
-            Assert.True(New SampleIPrincipal("PAOLO", "altro").Identity.IsAuthenticated)
+            Assert.True(New SampleIPrincipal("PAOLO", "").Identity.IsAuthenticated)
             Assert.Single(f.Testi)
             Assert.Equal(1, TestDb.Sql(db, "SELECT Login FROM Accesso").Rows.Count)
         End Using

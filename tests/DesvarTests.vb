@@ -82,20 +82,25 @@ Public Class DesvarTests
 
     <Fact>
     Public Sub UnSalvataggioFallitoLasciaLaFinestraAperta()
-        Dim aperta As Boolean, testo As String = Nothing
-        Using f As New Finestre()
+        Dim aperta, apertaDopoEsci As Boolean, testo As String = Nothing
+        Using f As New Finestre("OK", "Yes")
             Apri(f, Sub(g, frm)
                         Scrivi(g, 0, "Descrizione", "Pezzo")
                         TestDb.Sql(db, "UPDATE DesVar SET Descrizione = 'Pezzi singoli' WHERE Codice = 'PZ'")
                         Premi(frm, "cmdSalva")
                         aperta = frm.Visible
+                        ' Saving on Esci fails the same way: the window stays open too.
+                        Premi(frm, "cmdEsci")
+                        apertaDopoEsci = frm.Visible
                         testo = Mostrato(g)
                         frm.Close()
                     End Sub)
-            Assert.Equal(1, f.Testi.Count)
+            Assert.Equal(3, f.Testi.Count)
             Assert.Contains("Concurrency", f.Testi(0))
+            Assert.Contains("Concurrency", f.Testi(2))
         End Using
         Assert.True(aperta)
+        Assert.True(apertaDopoEsci)
         Assert.Contains("UM|PZ|Pezzo|1", testo)
         Assert.Equal("UM|PZ|Pezzi singoli|1;UM|KG|Chilogrammi|2;LI|EN|Inglese|3", Salvato())
     End Sub
