@@ -44,14 +44,12 @@ Public Class frmCambiaPassword
 
 
                 ' 3) Modifica password in db 
-                Dim ris As Integer
-
                 Try
                     connessione.Open()
                     cmdUpdateAccesso.Parameters("@Hash").Value = s64
                     cmdUpdateAccesso.Parameters("@Salt").Value = salt
                     cmdUpdateAccesso.Parameters("@Login").Value = Trim(txtLogin.Text).ToLower
-                    ris = cmdUpdateAccesso.ExecuteNonQuery
+                    cmdUpdateAccesso.ExecuteNonQuery()
                 Finally
                     connessione.Close()
                 End Try

@@ -25,19 +25,19 @@ Public Class frmStampa
                 Dim cmd As OleDbCommand
                 cmd = New OleDbCommand("SELECT Preventivi_locale.pre_id, Preventivi_locale.pre_idprec, Preventivi_locale.pre_id_rifest, Preventivi_locale.pre_accettato, Preventivi_locale.pre_dir, Preventivi_locale.pre_data, Preventivi_locale.pre_codcli, Clienti.cli_ragsoc, Preventivi_locale.pre_descrizione, Preventivi_locale.pre_notegenerali FROM Preventivi_locale LEFT JOIN Clienti ON Preventivi_locale.pre_codcli = Clienti.cli_codice WHERE Preventivi_locale.pre_id = " & codice, connessione)
 
-                Dim disadapter As New OleDbDataAdapter(cmd)
+                Dim adapterDati As New OleDbDataAdapter(cmd)
                 Dim dtDati As New DataTable
-                disadapter.Fill(dtDati)
+                adapterDati.Fill(dtDati)
                 myReport.SetDataSource(dtDati)
 
 
                 Dim cmd2 As OleDbCommand
                 cmd2 = New OleDbCommand("SELECT RighePreventivo.rigpre_id, RighePreventivo.pre_id, RighePreventivo.codart, Articoli.art_descri, RighePreventivo.qta FROM RighePreventivo LEFT JOIN Articoli ON RighePreventivo.codart=Articoli.art_codice WHERE RighePreventivo.pre_id = " & codice, connessione)
 
-                Dim ddisadapter As New OleDbDataAdapter(cmd2)
-                Dim ddtDati As New DataTable
-                ddisadapter.Fill(ddtDati)
-                myReport.Subreports("rptRighePreventivo").SetDataSource(ddtDati)
+                Dim adapterRighe As New OleDbDataAdapter(cmd2)
+                Dim dtRighe As New DataTable
+                adapterRighe.Fill(dtRighe)
+                myReport.Subreports("rptRighePreventivo").SetDataSource(dtRighe)
 
                 Try
                     rptPreventivo1.VerifyDatabase()
